@@ -214,9 +214,16 @@ Public Class Form1
             End If
         Next
         'DataGridView降順ソート
-        dgvCol.Sort(dgvCol.Columns(0), System.ComponentModel.ListSortDirection.Descending)
+        dgvCol.Sort(New KinjiComparer)
         dgvCol.CurrentCell = Nothing
     End Sub
+    '近似度（列0の値）の降順に並べる比較（MonoのDataGridViewは書式付きの文字列で比較するため）
+    Private Class KinjiComparer
+        Implements IComparer
+        Public Function Compare(x As Object, y As Object) As Integer Implements IComparer.Compare
+            Return CDbl(y.Cells(0).Value).CompareTo(CDbl(x.Cells(0).Value))
+        End Function
+    End Class
     '色名検索
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         colorSearch()
