@@ -58,14 +58,14 @@ Public Class Form1
     '掴んでドラッグ
     Private Sub Green_Scroll(sender As Object, e As EventArgs) Handles Green.Scroll
         '緑を表示
-        Gval.Text = Green.Value
+        Gval.Value = Green.Value
         '結果を反映
         dispColor()
     End Sub
     '掴んでドラッグ
     Private Sub Blue_Scroll(sender As Object, e As EventArgs) Handles Blue.Scroll
         '青を表示
-        Bval.Text = Blue.Value
+        Bval.Value = Blue.Value
         '結果を反映
         dispColor()
     End Sub
