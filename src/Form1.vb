@@ -16,16 +16,16 @@ Public Class Form1
 
     '立ち上がり初期化
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim sHedder() As String = New String(iNum) {}
-        Dim sSplit() As String = New String(5) {}
+        Dim sLines() As String
+        Dim sSplit() As String
         '色名データを読み込み
-        sHedder = My.Resources.c_name.Split(vbCr)
+        sLines = My.Resources.c_name.Split(vbCr)
         ' Runs 0 To iNum inclusive, so the resource must hold at least iNum + 1 records; fewer
         ' throws IndexOutOfRangeException.
         For ix As Integer = 0 To iNum
             ' Each record holds tab-separated kana, name, then R, G, B in hex; a non-hex field
             ' throws FormatException.
-            sSplit = sHedder(ix).Split(vbTab)
+            sSplit = sLines(ix).Split(vbTab)
             sCol(ix).colKana = sSplit(0)
             sCol(ix).colName = sSplit(1)
             sCol(ix).colR = Convert.ToInt32(sSplit(2), 16)
